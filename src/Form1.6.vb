@@ -10,7 +10,15 @@ Partial Public Class Form1
     Dim hunter_today As String
     Dim arashi_today As String
     Dim slopara_today As String
+    Dim dice_today As String
+    Dim pirates_today As String
+    Dim milliondx_today As String
+    Dim millionkd_today As String
+    Dim seven_today As String
+    Dim alice_today As String
+    Dim timer_flag As Boolean
     Dim greno As Integer
+    Dim gpirates As Integer
     Dim huntg As Integer
     Dim arasig As Integer
     Dim gslo As Integer

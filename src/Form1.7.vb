@@ -363,7 +363,6 @@ Partial Public Class Form1
     ''' time.
     ''' </summary>
     Dim dtNow As DateTime = System.DateTime.Now  '現時刻を取得
-    Dim t As New System.Windows.Forms.Timer()
     Dim bw As New System.ComponentModel.BackgroundWorker
     Public Sub New()
         ' この呼び出しは、Windows フォーム デザイナで必要です。

@@ -18,6 +18,14 @@ Partial Public Class Form1
 
     Dim raku As Boolean
 
+    ''' <summary>
+    ''' Called by bgWorker_DoWork on the worker thread while aflag is set, so it only sets raku and
+    ''' touches no control.
+    ''' </summary>
+    Private Sub rakut()
+        raku = True
+    End Sub
+
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
     Friend WithEvents Button1 As System.Windows.Forms.Button
