@@ -1,3 +1,5 @@
+Imports System.ComponentModel
+Imports System.Configuration
 Imports System.Reflection
 Imports WindowsApplication1
 Imports WindowsApplication1.My
@@ -13,10 +15,14 @@ Module Driver
 
     ''' <summary>
     ''' Puts every saved setting back to its default, then saves the given name and value pairs,
-    ''' as a previous run's close_save would have left them.
+    ''' as a previous run's close_save would have left them. Each default is set by hand, as
+    ''' Mono's Reset keeps the values that an earlier process saved.
     ''' </summary>
     Sub SaveSettings(ParamArray pairs() As Object)
-        MySettings.Default.Reset()
+        For Each setting As SettingsProperty In MySettings.Default.Properties
+            MySettings.Default(setting.Name) =
+                TypeDescriptor.GetConverter(setting.PropertyType).ConvertFromInvariantString(setting.DefaultValue)
+        Next
         For i As Integer = 0 To pairs.Length - 1 Step 2
             MySettings.Default(pairs(i)) = pairs(i + 1)
         Next
