@@ -26,4 +26,13 @@ Public Class StartTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub AutoStartRunsTheChainToTheSiteWithAnIdWithNothingClicked()
+        SaveSettings("autostart", True, "textbox15", "kd-id", "textbox18", "kd-pass")
+        Using form = Started(New Form1())
+            Assert.Equal(7, form.flagck)
+            Assert.Equal("7", form.Label9.Text)
+        End Using
+    End Sub
+
 End Class
