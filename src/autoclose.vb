@@ -23,9 +23,8 @@ Public Class autoclose
                 Exit For
             End If
         Next
-        ' The tool exits whenever the label still reads 1秒 after the loop, which includes a cancel
-        ' during the final second.
-        If Label2.Text = 1 & "秒" Then
+        ' The tool exits when the countdown reached 1秒 with no cancel, even one in the final second.
+        If Label2.Text = 1 & "秒" And StopFlag = False Then
 
             Form1.close_save()
             Form1 = Nothing
