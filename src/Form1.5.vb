@@ -205,9 +205,9 @@ Partial Public Class Form1
             Next
         End If
 
-        ' There is no Else branch here, so when Label43 is already filled, CheckBox1 stays False
-        ' and no timer is started.
-        If Label43.Text = "" Then
+        ' Only this site's page is read. There is no Else branch here, so when Label43 is already
+        ' filled, CheckBox1 stays False and no timer is started.
+        If Label43.Text = "" And url.Contains("http://slot777.jp/") Then
             pg = WebBrowser1.Document.Title()
             If pg.IndexOf("トップページ") >= 0 Then
                 '回収

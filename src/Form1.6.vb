@@ -134,9 +134,10 @@ Partial Public Class Form1
         Dim myEncoding As System.Text.Encoding
         Dim mySr As System.IO.StreamReader
         Dim myString As String
+        ' A network error skips to the next statement, so the reader and stream are still closed.
+        On Error Resume Next
 
-        ' This blocks the UI thread until the page arrives. A network error throws out of the
-        ' click handler, and nothing here catches it.
+        ' This blocks the UI thread until the page arrives.
         myStream = c.OpenRead("http://dice-online.jp/")
 
         '取得する文字コードを指定する
@@ -184,11 +185,10 @@ Partial Public Class Form1
             End If
             counter += 1
             ' counter reaches 15 on the third pass of the fifth tick. That pass adds 1 here and 1
-            ' below, so the MsgBox shows 3 and the loop ends.
+            ' below, so the loop ends.
             If counter = 15 Then
                 i += 1
 
-                MsgBox(i)
                 t.Stop()
                 WebBrowser1.Refresh()
             End If
@@ -360,14 +360,14 @@ Partial Public Class Form1
         Dim lotorenosa As Integer
         Dim totalrenosa As Integer
 
-        ' Each left operand goes to CDbl without GetNumber, so a non-numeric or empty
+        ' Each right operand goes to CDbl without GetNumber, so a non-numeric or empty
         ' Label34-style value throws InvalidCastException. CInt rounds half to even, so a
         ' difference of 10.5 becomes 10.
-        ptrenosa = CInt(CDbl(Label34.Text) - CDbl(GetNumber(Label4.Text)))
-        gorenosa = CInt(CDbl(Label35.Text) - CDbl(GetNumber(Label6.Text)))
-        exprenosa = CInt(CDbl(Label36.Text) - CDbl(GetNumber(Label10.Text)))
-        lotorenosa = CInt(CDbl(Label50.Text) - CDbl(GetNumber(Label49.Text)))
-        totalrenosa = CInt(CDbl(Label65.Text) - CDbl(GetNumber(Label64.Text)))
+        ptrenosa = CInt(CDbl(GetNumber(Label4.Text)) - CDbl(Label34.Text))
+        gorenosa = CInt(CDbl(GetNumber(Label6.Text)) - CDbl(Label35.Text))
+        exprenosa = CInt(CDbl(GetNumber(Label10.Text)) - CDbl(Label36.Text))
+        lotorenosa = CInt(CDbl(GetNumber(Label49.Text)) - CDbl(Label50.Text))
+        totalrenosa = CInt(CDbl(GetNumber(Label64.Text)) - CDbl(Label65.Text))
 
         ' Only the first positive gain is shown, in this order: PT, G, EXP, loto, 枚. EXP needs
         ' more than 5. With PT = 3 and G = 50 the label shows "3PT".
@@ -427,8 +427,8 @@ Partial Public Class Form1
         If huntotal > 0 Then
             Label79.Text = GetNumber(Mid(TextBox8.Text, huntotal - 6, 6))
         End If
-        ' Here the GetNumber side is the minuend, the reverse of the reno, arashi and slopara
-        ' methods. Keep this order when editing.
+        ' The GetNumber side, the balance after the chance, is the minuend, as in the reno, arashi
+        ' and slopara methods. Keep this order when editing.
         pthunsa = CInt(CDbl(GetNumber(Label7.Text)) - CDbl(Label37.Text))
         gohunsa = CInt(CDbl(GetNumber(Label8.Text)) - CDbl(Label38.Text))
         exphunsa = CInt(CDbl(GetNumber(Label11.Text)) - CDbl(Label39.Text))
@@ -466,11 +466,11 @@ Partial Public Class Form1
         Dim exparashisa As Integer
         Dim lotoarashisa As Integer
         Dim totalashisa As Integer
-        ptarashisa = CInt(CDbl(Label40.Text) - CDbl(GetNumber(Label14.Text)))
-        goarashisa = CInt(CDbl(Label41.Text) - CDbl(GetNumber(Label15.Text)))
-        exparashisa = CInt(CDbl(Label42.Text) - CDbl(GetNumber(Label16.Text)))
-        lotoarashisa = CInt(CDbl(Label57.Text) - CDbl(GetNumber(Label52.Text)))
-        totalashisa = CInt(CDbl(Label71.Text) - CDbl(GetNumber(Label67.Text)))
+        ptarashisa = CInt(CDbl(GetNumber(Label14.Text)) - CDbl(Label40.Text))
+        goarashisa = CInt(CDbl(GetNumber(Label15.Text)) - CDbl(Label41.Text))
+        exparashisa = CInt(CDbl(GetNumber(Label16.Text)) - CDbl(Label42.Text))
+        lotoarashisa = CInt(CDbl(GetNumber(Label52.Text)) - CDbl(Label57.Text))
+        totalashisa = CInt(CDbl(GetNumber(Label67.Text)) - CDbl(Label71.Text))
         ' This follows the same priority as reno: PT, then G, then EXP only above 5, then loto,
         ' then 枚.
         If ptarashisa > 0 Then
@@ -503,11 +503,11 @@ Partial Public Class Form1
         Dim expsloparasa As Integer
         Dim lotosloparasa As Integer
         Dim totalslosa As Integer
-        ptsloparasa = CInt(CDbl(Label43.Text) - CDbl(GetNumber(Label18.Text)))
-        gosloparasa = CInt(CDbl(Label44.Text) - CDbl(GetNumber(Label19.Text)))
-        expsloparasa = CInt(CDbl(Label45.Text) - CDbl(GetNumber(Label20.Text)))
-        lotosloparasa = CInt(CDbl(Label58.Text) - CDbl(GetNumber(Label53.Text)))
-        totalslosa = CInt(CDbl(Label72.Text) - CDbl(GetNumber(Label68.Text)))
+        ptsloparasa = CInt(CDbl(GetNumber(Label18.Text)) - CDbl(Label43.Text))
+        gosloparasa = CInt(CDbl(GetNumber(Label19.Text)) - CDbl(Label44.Text))
+        expsloparasa = CInt(CDbl(GetNumber(Label20.Text)) - CDbl(Label45.Text))
+        lotosloparasa = CInt(CDbl(GetNumber(Label53.Text)) - CDbl(Label58.Text))
+        totalslosa = CInt(CDbl(GetNumber(Label68.Text)) - CDbl(Label72.Text))
         ' This follows the same priority and the same EXP threshold of 5 as the other sites.
         If ptsloparasa > 0 Then
             slopara_today = ptsloparasa & "PT"

@@ -325,6 +325,7 @@ Partial Public Class Form1
         ' other title counts as done for this site and moves the chain to the next step.
         Select Case title.IndexOf("トップページ")
             Case Is >= 0
+                Dim clicked As Boolean = False
                 ' Only the first anchor whose text or title attribute is ログアウト is clicked.
                 For Each elem In WebBrowser3.Document.GetElementsByTagName("a")
 
@@ -332,6 +333,7 @@ Partial Public Class Form1
 
                     If elem.InnerText = "ログアウト" Then
                         elem.InvokeMember("Click")
+                        clicked = True
                         ' WaitFor pumps messages, so other events, including another
                         ' DocumentCompleted, can run during these three seconds.
                         WaitFor(3)
@@ -340,14 +342,17 @@ Partial Public Class Form1
 
                     ElseIf elem.GetAttribute("title") = "ログアウト" Then
                         elem.InvokeMember("Click")
+                        clicked = True
                         WaitFor(3)
                         WebBrowser3.Refresh()
                         Exit For
 
                     End If
                 Next
-                ' flagck is not advanced here. log_out reloads the same site, and the step only
-                ' moves on when a later load's title lacks the marker.
+                ' After a click flagck is not advanced. log_out reloads the same site, and the step
+                ' only moves on when a later load's title lacks the marker. A page with no logout
+                ' link is already signed out, so the step moves on at once.
+                If clicked = False Then flagck += 1
                 log_out()
             Case Else
                 WaitFor(3)
@@ -356,7 +361,7 @@ Partial Public Class Form1
                 WebBrowser3.Refresh()
                 log_out()
         End Select
-
+        ReleaseDC(hWnd, myDC)
 
     End Sub
 

@@ -272,7 +272,6 @@ Partial Public Class Form1
         If TextBox3.Text.Length > 1000 Then
             Select Case flagck
                 Case 1
-                    Call flagck_check()
                     Call reno()
                 Case 2
                     Call hunter()
@@ -455,11 +454,12 @@ Partial Public Class Form1
 
     Private Sub Form1_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         ' If AutoStart (CheckBox2) is not set, the user is asked to confirm. Answering No cancels
-        ' the close.
+        ' the close and keeps the timers.
         If CheckBox2.Checked = False Then
             Dim msgr = MsgBox("AutoStartが設定されていません。終了しますか？", MsgBoxStyle.YesNo, "確認")
             If msgr = MsgBoxResult.No Then
                 e.Cancel = True
+                Exit Sub
             End If
         End If
         Timer1.Dispose()

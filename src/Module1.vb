@@ -82,8 +82,13 @@ Module Module1
     End Function
 
     Declare Auto Function SendMessage Lib "user32" Alias "SendMessage" (ByVal hwnd As IntPtr, ByVal msg As Integer, ByVal wparam As IntPtr, ByVal lparam As IntPtr) As Integer
-    Declare Function GetSystemMetrics Lib "user32" Alias "GetSystemMetrics" (ByVal nIndex As Long) As Long
-    Declare Auto Function ScrollControlIntoView Lib "user32" Alias "ScrollControlIntoView" (ByVal activeControl As System.Windows.Forms.Control)
+    Declare Function GetSystemMetrics Lib "user32" Alias "GetSystemMetrics" (ByVal nIndex As Integer) As Integer
+    ''' <summary>
+    ''' user32 has no such export: the control's form scrolls it into view.
+    ''' </summary>
+    Sub ScrollControlIntoView(ByVal activeControl As System.Windows.Forms.Control)
+        activeControl.FindForm().ScrollControlIntoView(activeControl)
+    End Sub
     Declare Function GetDC Lib "user32" (ByVal hwnd As IntPtr) As IntPtr
     Declare Function GetWindowDC Lib "user32" (ByVal hwnd As IntPtr) As IntPtr
     Declare Function GetPixel Lib "gdi32" (ByVal hdc As IntPtr, ByVal nXPos As Integer, ByVal nYPos As Integer) As Integer
@@ -114,7 +119,7 @@ Module Module1
 
 #Region " キー・マウス操作API"
     Declare Function GetCursorInfo Lib "user32" (ByRef pci As CURSORINFO) As Boolean
-    Declare Function GetAsyncKeyState Lib "user32.dll" (ByVal vKey As Long) As Integer
+    Declare Function GetAsyncKeyState Lib "user32.dll" (ByVal vKey As Integer) As Short
 #Disable Warning BC42105 ' 関数はすべてのコード パスでは値を返しません。
     ''' <summary>
     ''' cbSize must hold the size of this structure before GetCursorInfo is called, or the call
@@ -135,7 +140,7 @@ Module Module1
 
     Public Declare Function mouse_event Lib "user32.dll" (ByVal dwFlags As Integer, ByVal dx As Integer, _
 dy As Integer, ByVal cButtons As Integer, ByVal dwExtraInfo As Integer) As Integer
-    Declare Function SetCursorPos Lib "user32" (ByVal x As Long, ByVal y As Long) As Long
+    Declare Function SetCursorPos Lib "user32" (ByVal x As Integer, ByVal y As Integer) As Integer
     Public Declare Function SendInput Lib "user32" (ByVal nInputs As Integer, ByRef pInputs As INPUT, ByVal cbsize As Integer) As Integer
 #Disable Warning BC42105 ' 関数はすべてのコード パスでは値を返しません。
     ''' <summary>
@@ -151,9 +156,9 @@ dy As Integer, ByVal cButtons As Integer, ByVal dwExtraInfo As Integer) As Integ
         Dim mouseData As Integer
         Dim dwFlags As Integer
         Dim time As Integer
-        Dim dwExtraInfo As Integer
+        Dim dwExtraInfo As IntPtr
     End Structure
-    Declare Function timeGetTime Lib "winmm.dll" () As Long
+    Declare Function timeGetTime Lib "winmm.dll" () As Integer
 #Enable Warning BC42105 ' 関数はすべてのコード パスでは値を返しません。
 
 #End Region
