@@ -23,7 +23,8 @@ Public Class autoclose
                 Exit For
             End If
         Next
-        ' The tool exits when the countdown reached 1秒 with no cancel, even one in the final second.
+        ' The tool exits only when the countdown reached 1秒 and Cancel was never clicked, not even
+        ' in the final second.
         If Label2.Text = 1 & "秒" And StopFlag = False Then
 
             Form1.close_save()
