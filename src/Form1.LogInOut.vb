@@ -292,7 +292,7 @@ Partial Public Class Form1
         ' loading.
         If (WebBrowser3.IsBusy = True) Then Exit Sub
         If WebBrowser3.ReadyState <> WebBrowserReadyState.Complete Then Exit Sub
-        Dim firstPath As String, filePath As String, title As String
+        Dim firstPath As String, title As String
         Dim elem As HtmlElement
 
 

@@ -123,7 +123,7 @@ Partial Public Class Form1
             test61 = 0
         End If
 
-        Dim test81, test82, test83 As Integer
+        Dim test82, test83 As Integer
         If Not String.IsNullOrEmpty(GetNumber(My.Settings("Label8"))) Then
             test82 = Integer.Parse(GetNumber(My.Settings("Label8")))
         Else
@@ -285,7 +285,6 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Form1_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
 
-        Dim success As Boolean
         Dim resultdtNow As DateTime
         Dim hh As Integer = My.Settings("lastaccess").Hour
         Label30.Text = My.Settings("lastaccess")
@@ -383,7 +382,6 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub bw_DoWork(ByVal sender As Object,
                     ByVal e As System.ComponentModel.DoWorkEventArgs)
-        Dim worker As BackgroundWorker = DirectCast(sender, BackgroundWorker)
 
         '処理時間をかけるため２秒スリープ
         For i As Integer = 1 To 12

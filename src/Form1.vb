@@ -61,8 +61,6 @@ Partial Public Class Form1
     ''' Runs on the worker thread, and does work only while aflag is set.
     ''' </summary>
     Private Sub bgWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bgWorker.DoWork
-        Dim iCount As Integer = e.Argument
-        Dim bgWorker As System.ComponentModel.BackgroundWorker = sender
         If aflag = True Then
             rakut()
         End If

@@ -21,20 +21,20 @@ Module Module1
     ''' Waits waittime milliseconds by timeGetTime while pumping messages, with the same re-entrancy
     ''' as WaitFor.
     ''' </summary>
-    Public Function Wait(ByVal waittime As Long)
+    Public Sub Wait(ByVal waittime As Long)
         Dim StartTime As Long = timeGetTime()   '開始時刻を取得
 
         While timeGetTime() - StartTime < waittime
             Application.DoEvents()
         End While
-    End Function
+    End Sub
 
     ''' <summary>
     ''' Waits whole seconds by the system clock while pumping messages, so events, including
     ''' re-entrant calls into the caller, can run during the wait. Zero or a negative value returns
     ''' at once, and changing the clock changes the delay.
     ''' </summary>
-    Public Function WaitFor(ByVal second As Integer)
+    Public Sub WaitFor(ByVal second As Integer)
         ' 現在の時刻に秒化して設定
         Dim stopTime As Date
         stopTime = DateAdd("s", second, Now)
@@ -43,7 +43,7 @@ Module Module1
         Do While Now < stopTime
             Application.DoEvents()
         Loop
-    End Function
+    End Sub
 
     ''' <summary>
     ''' FindControls() 
