@@ -51,10 +51,6 @@ Partial Public Class Form1
     Friend WithEvents Label197 As System.Windows.Forms.Label
     Friend WithEvents Label198 As System.Windows.Forms.Label
     Private WithEvents t As New System.Windows.Forms.Timer()
-    <System.ComponentModel.Browsable(False)> Public Property DocumentStream() As System.IO.Stream
-
-    Public Property DocumentText() As String
-
 
 
     ''' <summary>

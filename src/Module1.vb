@@ -94,13 +94,6 @@ Module Module1
     Declare Function GetPixel Lib "gdi32" (ByVal hdc As IntPtr, ByVal nXPos As Integer, ByVal nYPos As Integer) As Integer
     Declare Function ReleaseDC Lib "user32" (ByVal hwnd As IntPtr, ByVal hdc As IntPtr) As IntPtr
 
-#Disable Warning BC42105 ' 関数はすべてのコード パスでは値を返しません。
-    <Serializable()> _
-    <ComVisible(True)> _
-    Public Class MarshalDirectiveExceptionInheritsSystemException
-    End Class
-#Enable Warning BC42105 ' 関数はすべてのコード パスでは値を返しません。
-
 #Region " 画面キャプチャー用 "
     'Windows API関数
     Declare Function FindWindowEx Lib "user32.dll" Alias "FindWindowExA" (ByVal hwndParent As Int32, _
@@ -120,7 +113,6 @@ Module Module1
 #Region " キー・マウス操作API"
     Declare Function GetCursorInfo Lib "user32" (ByRef pci As CURSORINFO) As Boolean
     Declare Function GetAsyncKeyState Lib "user32.dll" (ByVal vKey As Integer) As Short
-#Disable Warning BC42105 ' 関数はすべてのコード パスでは値を返しません。
     ''' <summary>
     ''' cbSize must hold the size of this structure before GetCursorInfo is called, or the call
     ''' fails.
@@ -136,13 +128,11 @@ Module Module1
         Dim x As Integer                ' LONG 
         Dim y As Integer                ' LONG 
     End Structure
-#Enable Warning BC42105 ' 関数はすべてのコード パスでは値を返しません。
 
     Public Declare Function mouse_event Lib "user32.dll" (ByVal dwFlags As Integer, ByVal dx As Integer, _
 dy As Integer, ByVal cButtons As Integer, ByVal dwExtraInfo As Integer) As Integer
     Declare Function SetCursorPos Lib "user32" (ByVal x As Integer, ByVal y As Integer) As Integer
     Public Declare Function SendInput Lib "user32" (ByVal nInputs As Integer, ByRef pInputs As INPUT, ByVal cbsize As Integer) As Integer
-#Disable Warning BC42105 ' 関数はすべてのコード パスでは値を返しません。
     ''' <summary>
     ''' This holds only the mouse member. SendInput's cbsize is the size of one INPUT.
     ''' </summary>
@@ -159,7 +149,6 @@ dy As Integer, ByVal cButtons As Integer, ByVal dwExtraInfo As Integer) As Integ
         Dim dwExtraInfo As IntPtr
     End Structure
     Declare Function timeGetTime Lib "winmm.dll" () As Integer
-#Enable Warning BC42105 ' 関数はすべてのコード パスでは値を返しません。
 
 #End Region
 
